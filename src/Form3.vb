@@ -1,0 +1,166 @@
+' Runs the quiz round: Load draws the first factor pair, and each answer submitted by Enter or the
+' button goes through clck, which scores it against the shown labels and draws the next pair.
+' Timer1 ticks once a second (set in the designer) and advances the sec and min clock. Quit stops
+' the clock, copies the elapsed time into NumTimeMin and NumTimeSec, and shows Form4. Quit runs
+' once lop reaches NumQuiz, or once min reaches 10.
+Public Class Form3
+    Inherits System.Windows.Forms.Form
+
+    Dim sec, min As Byte
+    ''' <summary>
+    ''' Counts submitted answers; clck compares it with NumQuiz after each one.
+    ''' </summary>
+    Dim lop As Short
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+    End Sub
+
+    ''' <summary>
+    ''' Hides instead of closing because Form3_Closing ends the whole program.
+    ''' </summary>
+    Private Sub Quit()
+        Dim Go As New Form4
+        Timer1.Enabled = False
+        NumTimeMin = min
+        NumTimeSec = sec
+        Go.Show()
+        Me.Hide()
+    End Sub
+
+    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        lop = 0
+        NumTrue = 0
+        Try
+            PowerButton1.Image = Image.FromFile("image\correct.gif")
+        Catch
+        End Try
+        sec = 0 : min = 0
+
+        Dim Con1 As Byte
+        Dim Con2 As Byte
+        Dim Con3 As Byte
+
+        Randomize()
+
+        ' Starting at 12 forces at least one draw. When TableNum is 3, a draw of 7 is rejected and
+        ' a draw of 5 is kept.
+        Con1 = 12
+        If CheckAnd2510 = True Then
+            Do Until Con1 <= TableNum Or Con1 = 2 Or Con1 = 5 Or Con1 = 10
+                Con1 = Int(Rnd() * 10) + 1
+
+            Loop
+        Else
+            Con1 = Int(Rnd() * TableNum) + 1
+
+        End If
+
+        Con2 = Int(Rnd() * 10) + 1
+        ' Randomly swaps sides, so the table factor is not always on the left.
+        Con3 = Int(Rnd() * 2)
+        If Con3 = 0 Then
+            Label1.Text = Con1
+            Label3.Text = Con2
+        Else
+            Label1.Text = Con2
+            Label3.Text = Con1
+        End If
+        Label5.Text = sec.ToString("00")
+        Label7.Text = min.ToString("00")
+
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+
+        sec = sec + 1
+        If sec = 60 Then
+            sec = 0
+            min = min + 1
+        End If
+        If sec < 10 Then
+            Label5.Text = sec.ToString("00")
+        Else
+            Label5.Text = sec.ToString
+        End If
+        ' 10 minutes of elapsed time ends the quiz.
+        If min = 10 Then
+            Quit()
+        End If
+        Label7.Text = min.ToString("00")
+    End Sub
+
+    Private Sub Form3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+        Dim g As Graphics
+        g = e.Graphics
+        ' Frames the clock labels.
+        g.DrawRectangle(New Pen(Color.Red, 2), 30, 95, 175, 70)
+    End Sub
+
+    Private Sub TextNumber1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextNumber1.KeyPress
+        If e.KeyChar = vbCr Then clck()
+    End Sub
+    Private Sub clck()
+        ' An empty entry is not counted as an answer.
+        If TextNumber1.Text = "" Then
+            TextNumber1.Focus()
+            Exit Sub
+        End If
+
+        ' Entries over 100 are ignored, so CByte below stays within Byte range.
+        If CInt(TextNumber1.Text) > 100 Then Exit Sub
+        lop = lop + 1
+        Dim Con1, Con2, Con5 As Byte
+        ' The factors are read back from the labels, so the labels must hold the current question.
+        Con1 = Label1.Text : Con2 = Label3.Text : Con5 = CByte(TextNumber1.Text)
+        If Con5 = Con1 * Con2 Then NumTrue += 1
+
+        Dim Con3 As Byte
+        Dim Con4 As Byte
+        Randomize()
+
+        Con3 = 12
+        If CheckAnd2510 = True Then
+            Do Until Con3 <= TableNum Or Con3 = 2 Or Con3 = 5 Or Con3 = 10
+                Con3 = Int(Rnd() * 10) + 1
+            Loop
+        Else
+            Con3 = Int(Rnd() * TableNum) + 1
+
+        End If
+
+
+        ' Con1 is reused as the second factor of the next question.
+        Con1 = Int(Rnd() * 10) + 1
+        Con4 = Int(Rnd() * 2)
+        If Con4 = 0 Then
+            Label1.Text = Con3
+            Label3.Text = Con1
+        Else
+            Label1.Text = Con1
+            Label3.Text = Con3
+        End If
+        TextNumber1.Text = ""
+        TextNumber1.Focus()
+        ' The next pair is already drawn before this check, but Quit hides it.
+        If lop = NumQuiz Then Quit()
+    End Sub
+
+    Private Sub Form3_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+        TextNumber1.Focus()
+    End Sub
+
+    Private Sub Form3_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        End
+    End Sub
+
+    Private Sub PowerButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PowerButton1.Click
+        ' Clicking does the same as pressing Enter in the answer box.
+        clck()
+    End Sub
+End Class
