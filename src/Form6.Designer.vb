@@ -55,6 +55,7 @@ Partial Class Form6
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(96, 39)
         Me.NumericUpDown1.TabIndex = 1
+        Me.NumericUpDown1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.NumericUpDown1.Value = New Decimal(New Integer() {10, 0, 0, 0})
         '
         'Label2
@@ -76,6 +77,7 @@ Partial Class Form6
         Me.NumericUpDown2.Name = "NumericUpDown2"
         Me.NumericUpDown2.Size = New System.Drawing.Size(96, 39)
         Me.NumericUpDown2.TabIndex = 3
+        Me.NumericUpDown2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.NumericUpDown2.Value = New Decimal(New Integer() {10, 0, 0, 0})
         '
         'CheckBox1
