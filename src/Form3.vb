@@ -99,7 +99,9 @@ Public Class Form3
         Dim g As Graphics
         g = e.Graphics
         ' Frames the clock labels.
-        g.DrawRectangle(New Pen(Color.Red, 2), 30, 95, 175, 70)
+        Using RedPen As New Pen(Color.Red, 2)
+            g.DrawRectangle(RedPen, 30, 95, 175, 70)
+        End Using
     End Sub
 
     Private Sub TextNumber1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextNumber1.KeyPress
