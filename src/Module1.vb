@@ -17,7 +17,7 @@ Module Module1
 
         ' The list includes this process itself, so a count above 1 means another copy is running.
         For Each p As Process In Process.GetProcessesByName(currentProcess.ProcessName)
-            NumRunProcess += CByte(1)
+            NumRunProcess += 1
         Next
 
         If NumRunProcess > 1 Then
@@ -27,8 +27,8 @@ Module Module1
             currentProcess.Close()
         Else
             Application.EnableVisualStyles()
-            Dim Result As New Form6
-            Application.Run(Result)
+            Dim Setup As New Form6
+            Application.Run(Setup)
         End If
 
     End Sub
