@@ -96,11 +96,9 @@ Public Class Form3
     End Sub
 
     Private Sub Form3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        Dim g As Graphics
-        g = e.Graphics
         ' Frames the clock labels.
         Using RedPen As New Pen(Color.Red, 2)
-            g.DrawRectangle(RedPen, 30, 95, 175, 70)
+            e.Graphics.DrawRectangle(RedPen, 30, 95, 175, 70)
         End Using
     End Sub
 
