@@ -1,16 +1,16 @@
 ' Runs the quiz round: Load draws the first factor pair, and each answer submitted by Enter or the
-' button goes through clck, which scores it against the shown labels and draws the next pair.
+' button goes through CheckAnswer, which scores it against the shown labels and draws the next pair.
 ' Timer1 ticks once a second (set in the designer) and advances the sec and min clock. Quit stops
 ' the clock, copies the elapsed time into NumTimeMin and NumTimeSec, and shows Form4. Quit runs
-' once lop reaches NumQuiz, or once min reaches 10.
+' once NumAnswers reaches NumQuiz, or once min reaches 10.
 Public Class Form3
     Inherits System.Windows.Forms.Form
 
     Dim sec, min As Byte
     ''' <summary>
-    ''' Counts submitted answers; clck compares it with NumQuiz after each one.
+    ''' Counts submitted answers; CheckAnswer compares it with NumQuiz after each one.
     ''' </summary>
-    Dim lop As Short
+    Dim NumAnswers As Short
 
     Public Sub New()
         MyBase.New()
@@ -34,7 +34,7 @@ Public Class Form3
 
     Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        lop = 0
+        NumAnswers = 0
         NumTrue = 0
         Try
             PowerButton1.Image = Image.FromFile("image\correct.gif")
@@ -103,9 +103,9 @@ Public Class Form3
     End Sub
 
     Private Sub TextNumber1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextNumber1.KeyPress
-        If e.KeyChar = vbCr Then clck()
+        If e.KeyChar = vbCr Then CheckAnswer()
     End Sub
-    Private Sub clck()
+    Private Sub CheckAnswer()
         ' An empty entry is not counted as an answer.
         If TextNumber1.Text = "" Then
             TextNumber1.Focus()
@@ -114,7 +114,7 @@ Public Class Form3
 
         ' Entries over 100 are ignored, so CByte below stays within Byte range.
         If CInt(TextNumber1.Text) > 100 Then Exit Sub
-        lop = lop + 1
+        NumAnswers = NumAnswers + 1
         Dim Con1, Con2, Con5 As Byte
         ' The factors are read back from the labels, so the labels must hold the current question.
         Con1 = Label1.Text : Con2 = Label3.Text : Con5 = CByte(TextNumber1.Text)
@@ -148,7 +148,7 @@ Public Class Form3
         TextNumber1.Text = ""
         TextNumber1.Focus()
         ' The next pair is already drawn before this check, but Quit hides it.
-        If lop = NumQuiz Then Quit()
+        If NumAnswers = NumQuiz Then Quit()
     End Sub
 
     Private Sub Form3_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
@@ -161,6 +161,6 @@ Public Class Form3
 
     Private Sub PowerButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PowerButton1.Click
         ' Clicking does the same as pressing Enter in the answer box.
-        clck()
+        CheckAnswer()
     End Sub
 End Class

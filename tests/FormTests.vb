@@ -49,7 +49,7 @@ Public Class FormTests
     <InlineData(True)>
     Sub TableFactorStaysWithinTheChosenTables(ByVal And2510 As Boolean)
         Dim Allowed As Integer() = If(And2510, {1, 2, 5, 10}, {1})
-        ' Questions with no factor 1, drawn by Form3_Load and by clck.
+        ' Questions with no factor 1, drawn by Form3_Load and by CheckAnswer.
         Dim WithoutOne As Integer() = {0, 0}
         For r As Integer = 1 To 40
             Dim Round As Form3 = NewRound(1, 255, And2510)
