@@ -42,34 +42,34 @@ Public Class Form3
         End Try
         sec = 0 : min = 0
 
-        Dim Con1 As Byte
-        Dim Con2 As Byte
-        Dim Con3 As Byte
+        Dim TableFactor As Byte
+        Dim OtherFactor As Byte
+        Dim Swap As Byte
 
         Randomize()
 
         ' Starting at 12 forces at least one draw. When TableNum is 3, a draw of 7 is rejected and
         ' a draw of 5 is kept.
-        Con1 = 12
+        TableFactor = 12
         If CheckAnd2510 = True Then
-            Do Until Con1 <= TableNum Or Con1 = 2 Or Con1 = 5 Or Con1 = 10
-                Con1 = Int(Rnd() * 10) + 1
+            Do Until TableFactor <= TableNum Or TableFactor = 2 Or TableFactor = 5 Or TableFactor = 10
+                TableFactor = Int(Rnd() * 10) + 1
 
             Loop
         Else
-            Con1 = Int(Rnd() * TableNum) + 1
+            TableFactor = Int(Rnd() * TableNum) + 1
 
         End If
 
-        Con2 = Int(Rnd() * 10) + 1
+        OtherFactor = Int(Rnd() * 10) + 1
         ' Randomly swaps sides, so the table factor is not always on the left.
-        Con3 = Int(Rnd() * 2)
-        If Con3 = 0 Then
-            Label1.Text = Con1
-            Label3.Text = Con2
+        Swap = Int(Rnd() * 2)
+        If Swap = 0 Then
+            Label1.Text = TableFactor
+            Label3.Text = OtherFactor
         Else
-            Label1.Text = Con2
-            Label3.Text = Con1
+            Label1.Text = OtherFactor
+            Label3.Text = TableFactor
         End If
         Label5.Text = sec.ToString("00")
         Label7.Text = min.ToString("00")
@@ -115,35 +115,35 @@ Public Class Form3
         ' Entries over 100 are ignored, so CByte below stays within Byte range.
         If CInt(TextNumber1.Text) > 100 Then Exit Sub
         NumAnswers = NumAnswers + 1
-        Dim Con1, Con2, Con5 As Byte
+        Dim Factor1, Factor2, Answer As Byte
         ' The factors are read back from the labels, so the labels must hold the current question.
-        Con1 = Label1.Text : Con2 = Label3.Text : Con5 = CByte(TextNumber1.Text)
-        If Con5 = Con1 * Con2 Then NumTrue += 1
+        Factor1 = Label1.Text : Factor2 = Label3.Text : Answer = CByte(TextNumber1.Text)
+        If Answer = Factor1 * Factor2 Then NumTrue += 1
 
-        Dim Con3 As Byte
-        Dim Con4 As Byte
+        Dim TableFactor As Byte
+        Dim Swap As Byte
         Randomize()
 
-        Con3 = 12
+        TableFactor = 12
         If CheckAnd2510 = True Then
-            Do Until Con3 <= TableNum Or Con3 = 2 Or Con3 = 5 Or Con3 = 10
-                Con3 = Int(Rnd() * 10) + 1
+            Do Until TableFactor <= TableNum Or TableFactor = 2 Or TableFactor = 5 Or TableFactor = 10
+                TableFactor = Int(Rnd() * 10) + 1
             Loop
         Else
-            Con3 = Int(Rnd() * TableNum) + 1
+            TableFactor = Int(Rnd() * TableNum) + 1
 
         End If
 
 
-        ' Con1 is reused as the second factor of the next question.
-        Con1 = Int(Rnd() * 10) + 1
-        Con4 = Int(Rnd() * 2)
-        If Con4 = 0 Then
-            Label1.Text = Con3
-            Label3.Text = Con1
+        ' Factor1 is reused as the second factor of the next question.
+        Factor1 = Int(Rnd() * 10) + 1
+        Swap = Int(Rnd() * 2)
+        If Swap = 0 Then
+            Label1.Text = TableFactor
+            Label3.Text = Factor1
         Else
-            Label1.Text = Con1
-            Label3.Text = Con3
+            Label1.Text = Factor1
+            Label3.Text = TableFactor
         End If
         TextNumber1.Text = ""
         TextNumber1.Focus()
